@@ -1,0 +1,6 @@
+''' <summary>
+''' Display only: each of the three tabs shows one fixed schema picture.
+''' </summary>
+Public Class schema
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class accueil
+    Inherits System.Windows.Forms.Form
+
+End Class
