@@ -5,7 +5,7 @@ Imports System.Data.OleDb
 Partial Public Class accueil
     Inherits System.Windows.Forms.Form
 
-    Private Sub Calc_stats_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Calc_stats_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Calc_stats.Click
 
         Dim loc_connect_a As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source = .\Resources\Collection.mdb"
         Dim cnx_a As New OleDbConnection(loc_connect_a)
@@ -220,13 +220,13 @@ Partial Public Class accueil
 
             'Coté graphique
             Dim les_240 As New Integer, les_240b2 As New Integer 'Le graphique fait 240 pixels, ce qui représente 100% de la somme de la cote et de l'achat. La longueur de chaque étiquette est proportionnelle à sa part de cette somme.
-            les_240 = ((rows6 / (rows6 + rows7)) * 240) 'Les deux lignes suivantes vont permettre de connaitre le pourcentage que va prendre l'étiquette 'Cote'
+            If rows6 + rows7 <> 0 Then les_240 = ((rows6 / (rows6 + rows7)) * 240) 'Les deux lignes suivantes vont permettre de connaitre le pourcentage que va prendre l'étiquette 'Cote'
 
             value_graph_cote_total.Size = New Size(les_240, 50)
 
             graph_cote_tot.Text = rows6 & "€"
 
-            les_240b2 = ((rows7 / (rows6 + rows7)) * 240) 'Les deux lignes suivantes vont permettre de connaitre le pourcentage que va prendre l'étiquette 'Achat'
+            If rows6 + rows7 <> 0 Then les_240b2 = ((rows7 / (rows6 + rows7)) * 240) 'Les deux lignes suivantes vont permettre de connaitre le pourcentage que va prendre l'étiquette 'Achat'
 
             value_graph_achat_total.Size = New Size(les_240b2, 50)
 
