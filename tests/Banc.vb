@@ -47,9 +47,14 @@ Friend Module Banc
         Executer("INSERT INTO AUTEURS (NOMouPseudo, Commentaires) VALUES (?, ?)", nom, role)
     End Sub
 
-    ''' <summary>The program's main window, opened as the program opens it: its default instance.</summary>
+    ''' <summary>The default instances of the program's forms, those that its own code opens.</summary>
+    Friend Function Fenetres() As Global.Gestionnaire_de_Collection_TelneTec.My.MyProject.MyForms
+        Return Global.Gestionnaire_de_Collection_TelneTec.My.MyProject.Forms
+    End Function
+
+    ''' <summary>The program's main window, opened as the program opens it.</summary>
     Friend Function Demarrer() As accueil
-        Dim fenetre As accueil = Global.Gestionnaire_de_Collection_TelneTec.My.MyProject.Forms.accueil
+        Dim fenetre As accueil = Fenetres().accueil
         fenetre.Show()
         Application.DoEvents()
         Return fenetre
