@@ -11,10 +11,10 @@ Public Class delete_album
 
     End Sub
 
-    Private Sub delete_album_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub delete_album_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
 
-        ' No album is chosen until the user picks one.
-        choix_album.SelectedIndex = -1
+        ' Each time the window opens, no album is chosen until the user picks one.
+        If Visible Then choix_album.SelectedIndex = -1
 
     End Sub
 

@@ -140,15 +140,22 @@ Public Class FenetrePrincipale
     End Sub
 
     <Fact>
-    Sub Fermer_la_suppression_sans_choix_ne_change_rien()
+    Sub Rouvrir_la_suppression_ne_choisit_aucun_album_et_la_fermer_sans_choix_ne_change_rien()
         NouvelleBase()
         AjouterAlbum("Lucien 1", "Casterman", 10, 20)
+        AjouterAlbum("Lucien 2", "Casterman", 10, 20)
+        AjouterAlbum("Lucien 3", "Casterman", 10, 20)
         Lancer(Sub()
                    Dim fenetre As accueil = Demarrer()
+                   Dialogue = Sub(dialogue_ouvert As Form)
+                                  CType(dialogue_ouvert, delete_album).choix_album.SelectedIndex = 1
+                                  CType(dialogue_ouvert, delete_album).supprimer.PerformClick()
+                              End Sub
+                   fenetre.delete.PerformClick()
                    Dialogue = Sub(dialogue_ouvert As Form) CType(dialogue_ouvert, delete_album).supprimer.PerformClick()
                    fenetre.SupprimerUnAlbumDeLaCollectionToolStripMenuItem.PerformClick()
-                   Assert.Equal(1, fenetre.view_collec.Rows.Count)
-                   Assert.Equal(DataRowState.Unchanged, fenetre.AlbumsDataSet.ALBUMS.Rows(0).RowState)
+                   Assert.Equal(2, fenetre.view_collec.Rows.Count)
+                   Assert.Equal(1, fenetre.AlbumsDataSet.ALBUMS.Rows.Cast(Of DataRow)().Count(Function(album) album.RowState = DataRowState.Deleted))
                End Sub)
     End Sub
 
