@@ -1246,7 +1246,6 @@ Partial Class accueil
         DataGridViewCellStyle4.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle4.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
         Me.view_auteurs.DefaultCellStyle = DataGridViewCellStyle4
-        Me.view_auteurs.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnEnter
         Me.view_auteurs.Location = New System.Drawing.Point(0, 66)
         Me.view_auteurs.Name = "view_auteurs"
         Me.view_auteurs.Size = New System.Drawing.Size(1524, 414)

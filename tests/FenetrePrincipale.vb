@@ -103,18 +103,38 @@ Public Class FenetrePrincipale
                End Sub)
     End Sub
 
+    Private Shared Function AuteursDeLaGrille(ByVal fenetre As accueil) As String()
+        Return fenetre.view_auteurs.Rows.Cast(Of DataGridViewRow)().Select(Function(ligne) String.Concat(ligne.Cells(0).Value, "/", ligne.Cells(1).Value)).ToArray()
+    End Function
+
     <Theory, InlineData(True), InlineData(False)>
-    Sub Enregistrer_ecrit_un_auteur_modifie_dans_la_grille(ByVal barre_outils As Boolean)
+    Sub Enregistrer_ecrit_un_auteur_modifie_dans_la_grille_et_la_grille_les_garde_tous(ByVal barre_outils As Boolean)
         NouvelleBase()
         AjouterAuteur("Franquin", "Dessinateur")
+        AjouterAuteur("Goscinny", "Scénariste")
+        AjouterAuteur("Margerin", "Dessinateur")
         Lancer(Sub()
                    Dim fenetre As accueil = Demarrer()
                    Onglet(fenetre, fenetre.TabAuteurs)
                    fenetre.view_auteurs.Rows(0).Cells(1).Value = "André"
                    fenetre.AUTEURSBindingSource.EndEdit()
                    If barre_outils Then fenetre.save.PerformClick() Else fenetre.EnregistrerLesModificationsToolStripMenuItem.PerformClick()
+                   Application.DoEvents()
                    Assert.Equal("André", Executer("SELECT Prenom FROM AUTEURS WHERE NOMouPseudo = 'Franquin'"))
-                   Assert.Equal("André", fenetre.AuteursDataSet4.AUTEURS.Rows(0)("Prenom"))
+                   Assert.Equal({"Franquin/André", "Goscinny/", "Margerin/"}, AuteursDeLaGrille(fenetre))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub Apres_Actualiser_l_onglet_Auteurs_montre_tous_les_auteurs()
+        NouvelleBase()
+        AjouterAuteur("Franquin", "Dessinateur")
+        AjouterAuteur("Goscinny", "Scénariste")
+        Lancer(Sub()
+                   Dim fenetre As accueil = Demarrer()
+                   fenetre.actualise.PerformClick()
+                   Onglet(fenetre, fenetre.TabAuteurs)
+                   Assert.Equal({"Franquin/", "Goscinny/"}, AuteursDeLaGrille(fenetre))
                End Sub)
     End Sub
 
