@@ -599,7 +599,7 @@ Partial Class accueil
         'choose_dessinateur
         '
         Me.choose_dessinateur.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.choose_dessinateur.DataSource = Me.AUTEURSBindingSource
+        Me.choose_dessinateur.DataSource = Me.AuteursDataSet4.AUTEURS
         Me.choose_dessinateur.DisplayMember = "NOMouPseudo"
         Me.choose_dessinateur.Font = New System.Drawing.Font("Trebuchet MS", 8.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.choose_dessinateur.ForeColor = System.Drawing.Color.SteelBlue

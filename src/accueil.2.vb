@@ -63,7 +63,7 @@ Partial Public Class accueil
             objCmd4.CommandText = "SELECT AVG(NbPlanches) FROM ALBUMS"
 
             objCmd4.ExecuteNonQuery()
-            rows4 = objCmd4.ExecuteScalar() 'On sait désormais la moyenne de planches par album
+            rows4 = ZeroSiVide(objCmd4.ExecuteScalar()) 'On sait désormais la moyenne de planches par album
 
 
             Dim objCmd5 As New OleDbCommand
@@ -71,7 +71,7 @@ Partial Public Class accueil
             objCmd5.CommandText = "SELECT SUM(NbPlanches) FROM ALBUMS"
 
             objCmd5.ExecuteNonQuery()
-            rows5 = objCmd5.ExecuteScalar() 'On sait désormais la somme des planches (total)
+            rows5 = ZeroSiVide(objCmd5.ExecuteScalar()) 'On sait désormais la somme des planches (total)
 
 
             Dim objCmd6 As New OleDbCommand
@@ -79,7 +79,7 @@ Partial Public Class accueil
             objCmd6.CommandText = "SELECT SUM(Cote) FROM ALBUMS"
 
             objCmd6.ExecuteNonQuery()
-            rows6 = objCmd6.ExecuteScalar() 'On sait désormais le total de la cote des albums
+            rows6 = ZeroSiVide(objCmd6.ExecuteScalar()) 'On sait désormais le total de la cote des albums
 
 
             Dim objCmd7 As New OleDbCommand
@@ -87,7 +87,7 @@ Partial Public Class accueil
             objCmd7.CommandText = "SELECT SUM(PrixAchat) FROM ALBUMS"
 
             objCmd7.ExecuteNonQuery()
-            rows7 = objCmd7.ExecuteScalar() 'On sait désormais le total en euros de la valeur d'achat de la collection
+            rows7 = ZeroSiVide(objCmd7.ExecuteScalar()) 'On sait désormais le total en euros de la valeur d'achat de la collection
 
 
             Dim objCmd8 As New OleDbCommand, rows8a As String
@@ -204,13 +204,13 @@ Partial Public Class accueil
             Dim avgserpauth As Single = rows / rows1
 
 
-            Dim average_planche_per_album As Integer = rows5 / rows
+            Dim average_planche_per_album As Integer = If(rows = 0, 0, rows5 / rows)
 
             Dim pricebuyperalbum As Integer = rows7 / rows_a
-            Dim pricebuypers As Integer = rows7 / rows
+            Dim pricebuypers As Integer = If(rows = 0, 0, rows7 / rows)
 
             Dim pricecoteperalbum As Integer = rows6 / rows_a
-            Dim pricecoteperse As Integer = rows6 / rows
+            Dim pricecoteperse As Integer = If(rows = 0, 0, rows6 / rows)
 
 
             achatparalbum.Text = "Valeur moyenne d'un album à l'achat : " & pricebuyperalbum & "€"
@@ -299,5 +299,13 @@ Partial Public Class accueil
         cnx_a.Close()
 
     End Sub
+
+    ''' <summary>
+    ''' SUM and AVG give NULL where no album has the value: the statistics count it as 0.
+    ''' </summary>
+    Private Shared Function ZeroSiVide(ByVal valeur As Object) As Object
+        If IsDBNull(valeur) Then Return 0
+        Return valeur
+    End Function
 
 End Class

@@ -90,6 +90,24 @@ Public Class FenetrePrincipale
                End Sub)
     End Sub
 
+    <Theory, InlineData(False), InlineData(True)>
+    Sub Le_demarrage_et_Recalculer_montrent_les_statistiques_sans_prix_ni_cote_ni_planches_ou_sans_series(ByVal sans_series As Boolean)
+        NouvelleBase()
+        For numero As Integer = 1 To 5
+            If sans_series Then AjouterAlbum("Gaston " & numero, "Dupuis", 10, 20) Else Executer("INSERT INTO ALBUMS (Titre, Editeur) VALUES (?, 'Dupuis')", "Gaston " & numero)
+        Next
+        If Not sans_series Then Executer("INSERT INTO SERIES VALUES ('Gaston', 'Humour', 0)")
+        Lancer(Sub()
+                   Dim fenetre As accueil = Demarrer()
+                   Assert.True(PanneauxVisibles(fenetre))
+                   Assert.Equal("Valeur moyenne d'une série à l'achat : 0€", fenetre.achatparserie.Text)
+                   fenetre.nbplanchesparserie.Text = ""
+                   fenetre.Calc_stats.PerformClick()
+                   Assert.Equal("Nombre de planches moyen par série : 0", fenetre.nbplanchesparserie.Text)
+                   Assert.Equal("Valeur moyenne d'une série à l'achat : 0€", fenetre.achatparserie.Text)
+               End Sub)
+    End Sub
+
     <Fact>
     Sub Recalculer_sous_cinq_albums_avertit()
         NouvelleBase()

@@ -58,6 +58,21 @@ Public Class SaisieAlbum
     End Sub
 
     <Fact>
+    Sub Creer_garde_le_scenariste_et_le_dessinateur_choisis_chacun_dans_sa_liste()
+        NouvelleBase()
+        AjouterAuteur("Goscinny", "Scénariste")
+        AjouterAuteur("Uderzo", "Dessinateur")
+        Lancer(Sub()
+                   Dim fenetre As accueil = Demarrer()
+                   fenetre.choose_scenarist.SelectedIndex = 0
+                   fenetre.choose_dessinateur.SelectedIndex = 1
+                   fenetre.create_album.PerformClick()
+                   Dim album As DataRow = fenetre.AlbumsDataSet.ALBUMS.Rows(0)
+                   Assert.Equal("Goscinny/Uderzo", String.Concat(album("Scénariste"), "/", album("Dessinateur")))
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub Actualiser_montre_ce_que_la_base_contient_desormais()
         NouvelleBase()
         Lancer(Sub()
