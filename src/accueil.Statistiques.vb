@@ -7,243 +7,238 @@ Partial Public Class accueil
 
     Private Sub Calc_stats_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Calc_stats.Click
 
-        Dim loc_connect_a As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source = .\Resources\Collection.mdb"
-        Dim cnx_a As New OleDbConnection(loc_connect_a)
-        Dim objCmd_a As New OleDbCommand
-        cnx_a.Open()
-        objCmd_a.Connection = cnx_a 'Etablissement de la connexion
-        objCmd_a.CommandText = "SELECT COUNT(*) FROM ALBUMS"
-        objCmd_a.ExecuteNonQuery()
+        Dim connectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source = .\Resources\Collection.mdb"
+        Dim myConnexionSql As New OleDbConnection(connectionString)
+        Dim comptage_albums As New OleDbCommand
+        myConnexionSql.Open()
+        comptage_albums.Connection = myConnexionSql 'Etablissement de la connexion
+        comptage_albums.CommandText = "SELECT COUNT(*) FROM ALBUMS"
+        comptage_albums.ExecuteNonQuery()
 
-        Dim rows_a As Integer = objCmd_a.ExecuteScalar() 'On sait désormais le nombre total d'albums dans la table ALBUMS
+        Dim nbr_albums As Integer = comptage_albums.ExecuteScalar() 'On sait désormais le nombre total d'albums dans la table ALBUMS
 
 
-        If rows_a < 5 Then
-            MsgBox("Vous avez actuelement " & rows_a & " albums dans votre collection. Pour acceder aux statistiques complètes, vous devez avoir au moins 5 albums correctement renseignés.", MsgBoxStyle.Exclamation)
+        If nbr_albums < 5 Then
+            MsgBox("Vous avez actuelement " & nbr_albums & " albums dans votre collection. Pour acceder aux statistiques complètes, vous devez avoir au moins 5 albums correctement renseignés.", MsgBoxStyle.Exclamation)
         Else
             MsgBox("Veuillez patienter pendant le calcul des statistiques... Le temps de cette opération varie selon la taille de votre collection...", MsgBoxStyle.Information)
 
-            Dim objCmd As New OleDbCommand, rows As Integer
+            Dim comptage_series As New OleDbCommand, nbr_series As Integer
 
-            Dim rows1 As Integer, rows2 As Integer, rows3 As Integer, rows4 As Integer, rows5 As Integer, rows6 As Integer, rows7 As Integer
+            Dim nbr_auteurs As Integer, nb_scenaristes As Integer, nb_dessinateurs As Integer, nb_planches_moyen As Integer, nb_planches_total As Integer, Cote_Total As Integer, Achat_Total As Integer
 
-            objCmd.Connection = cnx_a 'Etablissement de la connexion
-            objCmd.CommandText = "SELECT COUNT(*) FROM SERIES"
+            comptage_series.Connection = myConnexionSql 'Etablissement de la connexion
+            comptage_series.CommandText = "SELECT COUNT(*) FROM SERIES"
 
-            objCmd.ExecuteNonQuery()
-            rows = objCmd.ExecuteScalar() 'On sait désormais le nombre total de séries différentes dans la collection
-
-
-            Dim objCmd1 As New OleDbCommand
-            objCmd1.Connection = cnx_a 'Etablissement de la connexion
-            objCmd1.CommandText = "SELECT COUNT(*) FROM AUTEURS"
-
-            objCmd1.ExecuteNonQuery()
-            rows1 = objCmd1.ExecuteScalar() 'On sait désormais le nombre total d'auteurs
+            comptage_series.ExecuteNonQuery()
+            nbr_series = comptage_series.ExecuteScalar() 'On sait désormais le nombre total de séries différentes dans la collection
 
 
-            Dim objCmd2 As New OleDbCommand
-            objCmd2.Connection = cnx_a 'Etablissement de la connexion
-            objCmd2.CommandText = "SELECT COUNT(*) FROM AUTEURS WHERE Commentaires = 'Scénariste'"
+            Dim comptage_auteurs As New OleDbCommand
+            comptage_auteurs.Connection = myConnexionSql 'Etablissement de la connexion
+            comptage_auteurs.CommandText = "SELECT COUNT(*) FROM AUTEURS"
 
-            objCmd2.ExecuteNonQuery()
-            rows2 = objCmd2.ExecuteScalar() 'On sait désormais le nombre de scénaristes
-
-
-            Dim objCmd3 As New OleDbCommand
-            objCmd3.Connection = cnx_a 'Etablissement de la connexion
-            objCmd3.CommandText = "SELECT COUNT(*) FROM AUTEURS WHERE Commentaires = 'Dessinateur'"
-
-            objCmd3.ExecuteNonQuery()
-            rows3 = objCmd3.ExecuteScalar() 'On sait désormais le nombre de dessinateurs
+            comptage_auteurs.ExecuteNonQuery()
+            nbr_auteurs = comptage_auteurs.ExecuteScalar() 'On sait désormais le nombre total d'auteurs
 
 
-            Dim objCmd4 As New OleDbCommand
-            objCmd4.Connection = cnx_a 'Etablissement de la connexion
-            objCmd4.CommandText = "SELECT AVG(NbPlanches) FROM ALBUMS"
+            Dim Auteurs_Scenaristes As New OleDbCommand
+            Auteurs_Scenaristes.Connection = myConnexionSql 'Etablissement de la connexion
+            Auteurs_Scenaristes.CommandText = "SELECT COUNT(*) FROM AUTEURS WHERE Commentaires = 'Scénariste'"
 
-            objCmd4.ExecuteNonQuery()
-            rows4 = ZeroSiVide(objCmd4.ExecuteScalar()) 'On sait désormais la moyenne de planches par album
-
-
-            Dim objCmd5 As New OleDbCommand
-            objCmd5.Connection = cnx_a 'Etablissement de la connexion
-            objCmd5.CommandText = "SELECT SUM(NbPlanches) FROM ALBUMS"
-
-            objCmd5.ExecuteNonQuery()
-            rows5 = ZeroSiVide(objCmd5.ExecuteScalar()) 'On sait désormais la somme des planches (total)
+            Auteurs_Scenaristes.ExecuteNonQuery()
+            nb_scenaristes = Auteurs_Scenaristes.ExecuteScalar() 'On sait désormais le nombre de scénaristes
 
 
-            Dim objCmd6 As New OleDbCommand
-            objCmd6.Connection = cnx_a 'Etablissement de la connexion
-            objCmd6.CommandText = "SELECT SUM(Cote) FROM ALBUMS"
+            Dim Auteurs_Dessinateurs As New OleDbCommand
+            Auteurs_Dessinateurs.Connection = myConnexionSql 'Etablissement de la connexion
+            Auteurs_Dessinateurs.CommandText = "SELECT COUNT(*) FROM AUTEURS WHERE Commentaires = 'Dessinateur'"
 
-            objCmd6.ExecuteNonQuery()
-            rows6 = ZeroSiVide(objCmd6.ExecuteScalar()) 'On sait désormais le total de la cote des albums
-
-
-            Dim objCmd7 As New OleDbCommand
-            objCmd7.Connection = cnx_a 'Etablissement de la connexion
-            objCmd7.CommandText = "SELECT SUM(PrixAchat) FROM ALBUMS"
-
-            objCmd7.ExecuteNonQuery()
-            rows7 = ZeroSiVide(objCmd7.ExecuteScalar()) 'On sait désormais le total en euros de la valeur d'achat de la collection
+            Auteurs_Dessinateurs.ExecuteNonQuery()
+            nb_dessinateurs = Auteurs_Dessinateurs.ExecuteScalar() 'On sait désormais le nombre de dessinateurs
 
 
-            Dim objCmd8 As New OleDbCommand, rows8a As String
+            Dim Stat_nbPlanches_moyen As New OleDbCommand
+            Stat_nbPlanches_moyen.Connection = myConnexionSql 'Etablissement de la connexion
+            Stat_nbPlanches_moyen.CommandText = "SELECT AVG(NbPlanches) FROM ALBUMS"
 
-            objCmd8.Connection = cnx_a 'Etablissement de la connexion
-            objCmd8.CommandText = "SELECT COUNT(*) FROM ALBUMS WHERE Editeur = 'Casterman'"
-
-            objCmd8.ExecuteNonQuery()
-            rows8a = objCmd8.ExecuteScalar() 'On sait désormais le nombre d'album de Casterman
-
-
-            Dim objCmd8b As New OleDbCommand, rows8b As String
-            objCmd8b.Connection = cnx_a 'Etablissement de la connexion
-            objCmd8b.CommandText = "SELECT COUNT(*) FROM ALBUMS WHERE Editeur = 'Dupuis'"
-
-            objCmd8b.ExecuteNonQuery()
-            rows8b = objCmd8b.ExecuteScalar() 'On sait désormais le nombre d'album de Dupuis
+            Stat_nbPlanches_moyen.ExecuteNonQuery()
+            nb_planches_moyen = ZeroSiVide(Stat_nbPlanches_moyen.ExecuteScalar()) 'On sait désormais la moyenne de planches par album
 
 
-            Dim objCmd8c As New OleDbCommand, rows8c As String
-            objCmd8c.Connection = cnx_a 'Etablissement de la connexion
-            objCmd8c.CommandText = "SELECT COUNT(*) FROM ALBUMS WHERE Editeur = 'Dargaud'"
+            Dim Stat_nbPlanches_Serie As New OleDbCommand
+            Stat_nbPlanches_Serie.Connection = myConnexionSql 'Etablissement de la connexion
+            Stat_nbPlanches_Serie.CommandText = "SELECT SUM(NbPlanches) FROM ALBUMS"
 
-            objCmd8c.ExecuteNonQuery()
-            rows8c = objCmd8c.ExecuteScalar() 'On sait désormais le nombre d'album de Dargaud
-
-
-            Dim objCmd8d As New OleDbCommand, rows8d As String
-            objCmd8d.Connection = cnx_a 'Etablissement de la connexion
-            objCmd8d.CommandText = "SELECT COUNT(*) FROM ALBUMS WHERE Editeur = 'Delcourt'"
-
-            objCmd8d.ExecuteNonQuery()
-            rows8d = objCmd8d.ExecuteScalar() 'On sait désormais le nombre d'album de Delcourt
+            Stat_nbPlanches_Serie.ExecuteNonQuery()
+            nb_planches_total = ZeroSiVide(Stat_nbPlanches_Serie.ExecuteScalar()) 'On sait désormais la somme des planches (total)
 
 
-            Dim nb8a As Integer, nb8b As Integer, nb8c As Integer, nb8d As Integer
-            If rows8a Is Nothing Then
-                nb8a = 0
+            Dim Value_Cote_totale As New OleDbCommand
+            Value_Cote_totale.Connection = myConnexionSql 'Etablissement de la connexion
+            Value_Cote_totale.CommandText = "SELECT SUM(Cote) FROM ALBUMS"
+
+            Value_Cote_totale.ExecuteNonQuery()
+            Cote_Total = ZeroSiVide(Value_Cote_totale.ExecuteScalar()) 'On sait désormais le total de la cote des albums
+
+
+            Dim Value_PrixAchat_totale As New OleDbCommand
+            Value_PrixAchat_totale.Connection = myConnexionSql 'Etablissement de la connexion
+            Value_PrixAchat_totale.CommandText = "SELECT SUM(PrixAchat) FROM ALBUMS"
+
+            Value_PrixAchat_totale.ExecuteNonQuery()
+            Achat_Total = ZeroSiVide(Value_PrixAchat_totale.ExecuteScalar()) 'On sait désormais le total en euros de la valeur d'achat de la collection
+
+
+            Dim CastermanCpt As New OleDbCommand, Casterman As String
+
+            CastermanCpt.Connection = myConnexionSql 'Etablissement de la connexion
+            CastermanCpt.CommandText = "SELECT COUNT(*) FROM ALBUMS WHERE Editeur = 'Casterman'"
+
+            CastermanCpt.ExecuteNonQuery()
+            Casterman = CastermanCpt.ExecuteScalar() 'On sait désormais le nombre d'album de Casterman
+
+
+            Dim DupuisCpt As New OleDbCommand, Dupuis As String
+            DupuisCpt.Connection = myConnexionSql 'Etablissement de la connexion
+            DupuisCpt.CommandText = "SELECT COUNT(*) FROM ALBUMS WHERE Editeur = 'Dupuis'"
+
+            DupuisCpt.ExecuteNonQuery()
+            Dupuis = DupuisCpt.ExecuteScalar() 'On sait désormais le nombre d'album de Dupuis
+
+
+            Dim DargaudCpt As New OleDbCommand, Dargaud As String
+            DargaudCpt.Connection = myConnexionSql 'Etablissement de la connexion
+            DargaudCpt.CommandText = "SELECT COUNT(*) FROM ALBUMS WHERE Editeur = 'Dargaud'"
+
+            DargaudCpt.ExecuteNonQuery()
+            Dargaud = DargaudCpt.ExecuteScalar() 'On sait désormais le nombre d'album de Dargaud
+
+
+            Dim DelcourtCpt As New OleDbCommand, Delcourt As String
+            DelcourtCpt.Connection = myConnexionSql 'Etablissement de la connexion
+            DelcourtCpt.CommandText = "SELECT COUNT(*) FROM ALBUMS WHERE Editeur = 'Delcourt'"
+
+            DelcourtCpt.ExecuteNonQuery()
+            Delcourt = DelcourtCpt.ExecuteScalar() 'On sait désormais le nombre d'album de Delcourt
+
+
+            Dim nb_casterman As Integer, nb_dupuis As Integer, nb_dargaud As Integer, nb_delcourt As Integer
+            If Casterman Is Nothing Then
+                nb_casterman = 0
             Else
-                nb8a = CInt(rows8a) 'Convertion de la valeur de rows8a dans un nombre nb8a.
+                nb_casterman = CInt(Casterman) 'Convertion de la valeur de Casterman dans un nombre nb_casterman.
             End If
 
-            If rows8b Is Nothing Then
-                nb8b = 0
+            If Dupuis Is Nothing Then
+                nb_dupuis = 0
             Else
-                nb8b = CInt(rows8b) 'Convertion de la valeur de rows8b dans un nombre nb8b.
+                nb_dupuis = CInt(Dupuis) 'Convertion de la valeur de Dupuis dans un nombre nb_dupuis.
             End If
 
-            If rows8c Is Nothing Then
-                nb8c = 0
+            If Dargaud Is Nothing Then
+                nb_dargaud = 0
             Else
-                nb8c = CInt(rows8c) 'Convertion de la valeur de rows8c dans un nombre nb8c.
+                nb_dargaud = CInt(Dargaud) 'Convertion de la valeur de Dargaud dans un nombre nb_dargaud.
             End If
 
-            If rows8d Is Nothing Then
-                nb8d = 0
+            If Delcourt Is Nothing Then
+                nb_delcourt = 0
             Else
-                nb8d = CInt(rows8d) 'Convertion de la valeur de rows8d dans un nombre nb8d.
+                nb_delcourt = CInt(Delcourt) 'Convertion de la valeur de Delcourt dans un nombre nb_delcourt.
             End If
 
 
-            Dim total_autres As Integer = nb8a + nb8b + nb8c + nb8d 'On fait la somme des étapes puis on peut adopter une stratégie différente pour la considérations des pourcentages de Casterman, Dupuis, Dargaud et Delcourt
+            Dim nb_connus As Integer = nb_casterman + nb_dupuis + nb_dargaud + nb_delcourt 'On fait la somme des étapes puis on peut adopter une stratégie différente pour la considérations des pourcentages de Casterman, Dupuis, Dargaud et Delcourt
 
-            Dim total_autres2 As Integer = rows_a - total_autres
-
-
-            Dim nbcastermandouble As Double = nb8a / rows_a * 100
-            Dim nbcasterman As Integer = CType(nbcastermandouble, Integer) 'On effectue la convertion du Double en Integer pour l'insérer dans le texte
-
-            Dim nbdupuisdouble As Double = nb8b / rows_a * 100
-            Dim nbdupuis As Integer = CType(nbdupuisdouble, Integer) 'On effectue la convertion du Double en Integer pour l'insérer dans le texte
-
-            Dim nbdargauddouble As Double = nb8c / rows_a * 100
-            Dim nbdargaud As Integer = CType(nbdargauddouble, Integer) 'On effectue la convertion du Double en Integer pour l'insérer dans le texte
-
-            Dim nbdelcourtdouble As Double = nb8d / rows_a * 100
-            Dim nbdelcourt As Integer = CType(nbdelcourtdouble, Integer) 'On effectue la convertion du Double en Integer pour l'insérer dans le texte
-
-            Dim nbautresdouble As Double = total_autres2 / rows_a * 100
-            Dim nbautres As Integer = CType(nbautresdouble, Integer) 'On effectue la convertion du Double en Integer pour l'insérer dans le texte
+            Dim nb_autres As Integer = nbr_albums - nb_connus
 
 
-            castermanpc.Text = nb8a & " Album(s) Casterman soit " & nbcasterman & "%" 'Modification des étiquettes pour la partie Editeurs
-            dupuispc.Text = nb8b & " Album(s) Dupuis soit " & nbdupuis & "%"
-            dargaudpc.Text = nb8c & " Album(s) Dargaud soit " & nbdargaud & "%"
-            delcourtpc.Text = nb8d & " Album(s) Delcourt soit " & nbdelcourt & "%"
-            autrespc.Text = total_autres2 & " Album(s) d'autres éditeurs soit " & nbautres & "%"
+            Dim per_casterman As Integer = nb_casterman / nbr_albums * 100 'On effectue la convertion du Double en Integer pour l'insérer dans le texte
 
-            Dim les_240b As New Integer, les_240d As New Integer, les_240c As New Integer, les_240a As New Integer, les_240autres As New Integer 'Le conteneur des barres fait 240 pixels, ce qui représente 100% des albums. Chaque éditeur reçoit une longueur proportionnelle à son nombre d'albums ; pour l'exemple, les_240b concerne les albums Casterman.
-            les_240b = ((nb8a / rows_a) * 240) 'Casterman
+            Dim per_dupuis As Integer = nb_dupuis / nbr_albums * 100 'On effectue la convertion du Double en Integer pour l'insérer dans le texte
 
-            les_240d = ((nb8b / rows_a) * 240) 'Dupuis
+            Dim per_dargaud As Integer = nb_dargaud / nbr_albums * 100 'On effectue la convertion du Double en Integer pour l'insérer dans le texte
 
-            les_240c = ((nb8c / rows_a) * 240) 'Dargaud
+            Dim per_delcourt As Integer = nb_delcourt / nbr_albums * 100 'On effectue la convertion du Double en Integer pour l'insérer dans le texte
 
-            les_240a = ((nb8d / rows_a) * 240) 'Delcourt
-
-            les_240autres = ((total_autres2 / rows_a) * 240) 'Autres
+            Dim per_autres As Integer = nb_autres / nbr_albums * 100 'On effectue la convertion du Double en Integer pour l'insérer dans le texte
 
 
-            castermanbarre.Size = New Size(les_240b, 16) 'Ici, la methode de geometrie va indiquer la longueur de l'étiquette qui est directement liée à la taille du conteneur (i.e : 240 px)
-            dupuisbarre.Size = New Size(les_240d, 16)
-            dargaudbarre.Size = New Size(les_240c, 16)
-            delcourtbarre.Size = New Size(les_240a, 16)
-            autresbarre.Size = New Size(les_240autres, 16)
+            castermanpc.Text = nb_casterman & " Album(s) Casterman soit " & per_casterman & "%" 'Modification des étiquettes pour la partie Editeurs
+            dupuispc.Text = nb_dupuis & " Album(s) Dupuis soit " & per_dupuis & "%"
+            dargaudpc.Text = nb_dargaud & " Album(s) Dargaud soit " & per_dargaud & "%"
+            delcourtpc.Text = nb_delcourt & " Album(s) Delcourt soit " & per_delcourt & "%"
+            autrespc.Text = nb_autres & " Album(s) d'autres éditeurs soit " & per_autres & "%"
+
+            Dim length_casterman As Integer, length_dupuis As Integer, length_dargaud As Integer, length_delcourt As Integer, length_autres As Integer 'Le conteneur des barres fait 240 pixels, ce qui représente 100% des albums. Chaque éditeur reçoit une longueur proportionnelle à son nombre d'albums.
+            length_casterman = ((nb_casterman / nbr_albums) * 240)
+
+            length_dupuis = ((nb_dupuis / nbr_albums) * 240)
+
+            length_dargaud = ((nb_dargaud / nbr_albums) * 240)
+
+            length_delcourt = ((nb_delcourt / nbr_albums) * 240)
+
+            length_autres = ((nb_autres / nbr_albums) * 240)
 
 
-            Dim avg_alb_series As Single = rows2 / rows1 * 100
-            Dim avg_alb_authors As Single = rows3 / rows1 * 100
-            Dim avgalb As Single = rows_a / rows
-            albumsparserie.Text = avgalb & " Albums par série"
-            Dim avgser As Single = rows_a / rows1
-            albumsparauteur.Text = avgser & " Albums par auteur"
-            Dim avgserpauth As Single = rows / rows1
+            castermanbarre.Size = New Size(length_casterman, 16) 'Ici, la methode de geometrie va indiquer la longueur de l'étiquette qui est directement liée à la taille du conteneur (i.e : 240 px)
+            dupuisbarre.Size = New Size(length_dupuis, 16)
+            dargaudbarre.Size = New Size(length_dargaud, 16)
+            delcourtbarre.Size = New Size(length_delcourt, 16)
+            autresbarre.Size = New Size(length_autres, 16)
 
 
-            Dim average_planche_per_album As Integer = If(rows = 0, 0, rows5 / rows)
+            Dim PercentScenaristes_Real As Single = nb_scenaristes / nbr_auteurs * 100
+            Dim PercentDessinateurs_Real As Single = nb_dessinateurs / nbr_auteurs * 100
+            Dim AlbumParSerie As Single = nbr_albums / nbr_series
+            albumsparserie.Text = AlbumParSerie & " Albums par série"
+            Dim AlbumParAuteur As Single = nbr_albums / nbr_auteurs
+            albumsparauteur.Text = AlbumParAuteur & " Albums par auteur"
+            Dim SerieParAuteur As Single = nbr_series / nbr_auteurs
 
-            Dim pricebuyperalbum As Integer = rows7 / rows_a
-            Dim pricebuypers As Integer = If(rows = 0, 0, rows7 / rows)
 
-            Dim pricecoteperalbum As Integer = rows6 / rows_a
-            Dim pricecoteperse As Integer = If(rows = 0, 0, rows6 / rows)
+            Dim nbplanches_version_moy_serie As Integer = If(nbr_series = 0, 0, nb_planches_total / nbr_series)
+
+            Dim PrixParAlbumAchat As Integer = Achat_Total / nbr_albums
+            Dim PrixParSerieAchat As Integer = If(nbr_series = 0, 0, Achat_Total / nbr_series)
+
+            Dim PrixParAlbumValue As Integer = Cote_Total / nbr_albums
+            Dim PrixParSerieValue As Integer = If(nbr_series = 0, 0, Cote_Total / nbr_series)
 
 
-            achatparalbum.Text = "Valeur moyenne d'un album à l'achat : " & pricebuyperalbum & "€"
-            achatparserie.Text = "Valeur moyenne d'une série à l'achat : " & pricebuypers & "€"
-            coteparalbum.Text = "Valeur moyenne d'un album à la cote : " & pricecoteperalbum & "€"
-            coteparserie.Text = "Valeur moyenne d'une série à la cote : " & pricecoteperse & "€"
+            achatparalbum.Text = "Valeur moyenne d'un album à l'achat : " & PrixParAlbumAchat & "€"
+            achatparserie.Text = "Valeur moyenne d'une série à l'achat : " & PrixParSerieAchat & "€"
+            coteparalbum.Text = "Valeur moyenne d'un album à la cote : " & PrixParAlbumValue & "€"
+            coteparserie.Text = "Valeur moyenne d'une série à la cote : " & PrixParSerieValue & "€"
 
             'Coté graphique
-            Dim les_240 As New Integer, les_240b2 As New Integer 'Le graphique fait 240 pixels, ce qui représente 100% de la somme de la cote et de l'achat. La longueur de chaque étiquette est proportionnelle à sa part de cette somme.
-            If rows6 + rows7 <> 0 Then les_240 = ((rows6 / (rows6 + rows7)) * 240) 'Les deux lignes suivantes vont permettre de connaitre le pourcentage que va prendre l'étiquette 'Cote'
+            Dim graph_length_cote As Integer, graph_length_achat As Integer 'Le graphique fait 240 pixels, ce qui représente 100% de la somme de la cote et de l'achat. La longueur de chaque étiquette est proportionnelle à sa part de cette somme.
+            If Cote_Total + Achat_Total <> 0 Then graph_length_cote = ((Cote_Total / (Cote_Total + Achat_Total)) * 240) 'Les deux lignes suivantes vont permettre de connaitre le pourcentage que va prendre l'étiquette 'Cote'
 
-            value_graph_cote_total.Size = New Size(les_240, 50)
+            value_graph_cote_total.Size = New Size(graph_length_cote, 50)
 
-            graph_cote_tot.Text = rows6 & "€"
+            graph_cote_tot.Text = Cote_Total & "€"
 
-            If rows6 + rows7 <> 0 Then les_240b2 = ((rows7 / (rows6 + rows7)) * 240) 'Les deux lignes suivantes vont permettre de connaitre le pourcentage que va prendre l'étiquette 'Achat'
+            If Cote_Total + Achat_Total <> 0 Then graph_length_achat = ((Achat_Total / (Cote_Total + Achat_Total)) * 240) 'Les deux lignes suivantes vont permettre de connaitre le pourcentage que va prendre l'étiquette 'Achat'
 
-            value_graph_achat_total.Size = New Size(les_240b2, 50)
+            value_graph_achat_total.Size = New Size(graph_length_achat, 50)
 
-            graph_achat_tot.Text = rows7 & "€"
+            graph_achat_tot.Text = Achat_Total & "€"
 
-            nbplanchesparserie.Text = "Nombre de planches moyen par série : " & average_planche_per_album & ""
-            seriesparauteur.Text = avgserpauth & " Séries par auteur"
-            nbplanchestotal.Text = "Nombre de planches total : " & rows5 & ""
-            nbplanchesmoyen.Text = "Nombre de planches moyen par album : " & rows4 & ""
-            albums.Text = rows_a & " Albums"
-            series.Text = rows & " Séries"
-            auteurs.Text = rows1 & " Auteurs"
-            scenaristes.Text = rows2 & " Scénaristes (" & avg_alb_series & "%)"
-            dessinateurs.Text = rows3 & " Dessinateurs (" & avg_alb_authors & "%)"
+            nbplanchesparserie.Text = "Nombre de planches moyen par série : " & nbplanches_version_moy_serie & ""
+            seriesparauteur.Text = SerieParAuteur & " Séries par auteur"
+            nbplanchestotal.Text = "Nombre de planches total : " & nb_planches_total & ""
+            nbplanchesmoyen.Text = "Nombre de planches moyen par album : " & nb_planches_moyen & ""
+            albums.Text = nbr_albums & " Albums"
+            series.Text = nbr_series & " Séries"
+            auteurs.Text = nbr_auteurs & " Auteurs"
+            scenaristes.Text = nb_scenaristes & " Scénaristes (" & PercentScenaristes_Real & "%)"
+            dessinateurs.Text = nb_dessinateurs & " Dessinateurs (" & PercentDessinateurs_Real & "%)"
 
-            achattotal.Text = "Valeur totale de la collection à l'achat : " & rows7 & "€"
-            cotetotal.Text = "Valeur totale de la collection à la cote : " & rows6 & "€"
+            achattotal.Text = "Valeur totale de la collection à l'achat : " & Achat_Total & "€"
+            cotetotal.Text = "Valeur totale de la collection à la cote : " & Cote_Total & "€"
 
 
             Dim date_du_jour As Date = Date.Today
@@ -281,9 +276,8 @@ Partial Public Class accueil
             'Gestion de la taille du projet
 
 
-            Dim taillerep As Long = 0
-            taillerep = FileLen(".\Resources\Collection.mdb")
-            collec_size.Text = "Taille de la base : " & taillerep & " octets"
+            Dim LengthTotal_bd As Long = FileLen(".\Resources\Collection.mdb")
+            collec_size.Text = "Taille de la base : " & LengthTotal_bd & " octets"
 
             '/Gestion de la taille du projet
 
@@ -296,7 +290,7 @@ Partial Public Class accueil
             editeur_title.Visible = True
         End If
 
-        cnx_a.Close()
+        myConnexionSql.Close()
 
     End Sub
 
