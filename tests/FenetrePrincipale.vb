@@ -1,6 +1,6 @@
 ''' <summary>
-''' Jobs 1, 2, 5, 6 and 7: the start of the main window, Recalculer, Enregistrer, Quitter and the
-''' deletion of an album, through the main window as the program opens it.
+''' The start of the main window, Recalculer, Enregistrer, Quitter and the deletion of an album,
+''' through the main window as the program opens it.
 ''' </summary>
 Public Class FenetrePrincipale
 

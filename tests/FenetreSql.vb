@@ -1,6 +1,6 @@
 ''' <summary>
-''' Jobs 9, 10 and 11: the SQL window opened from the main window, its statements on the base, and the
-''' help and schema windows that it opens.
+''' The SQL window opened from the main window, its statements on the base, and the help and schema
+''' windows that it opens.
 ''' </summary>
 Public Class FenetreSql
 

@@ -2,8 +2,8 @@ Imports System.Reflection
 Imports Microsoft.Win32
 
 ''' <summary>
-''' Jobs 10, 12, 13 and 14: the about window, the licence manager, the help and the links of the main
-''' window. No test computes, types or stores a valid key: only its absence and wrong keys are tried.
+''' The about window, the licence manager, the help and the links of the main window. No test
+''' computes, types or stores a valid key: only its absence and wrong keys are tried.
 ''' </summary>
 Public Class LicenceEtLiens
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 3, 4 and 8: the album entry form (Nouv, Créer) and Actualiser, through the main window.
+''' The album entry form (Nouv, Créer) and Actualiser, through the main window.
 ''' </summary>
 Public Class SaisieAlbum
 
