@@ -66,12 +66,12 @@ Partial Public Class accueil
             nb_planches_moyen = ZeroSiVide(Stat_nbPlanches_moyen.ExecuteScalar()) 'On sait désormais la moyenne de planches par album
 
 
-            Dim Stat_nbPlanches_Serie As New OleDbCommand
-            Stat_nbPlanches_Serie.Connection = myConnexionSql 'Etablissement de la connexion
-            Stat_nbPlanches_Serie.CommandText = "SELECT SUM(NbPlanches) FROM ALBUMS"
+            Dim Stat_nbPlanches_total As New OleDbCommand
+            Stat_nbPlanches_total.Connection = myConnexionSql 'Etablissement de la connexion
+            Stat_nbPlanches_total.CommandText = "SELECT SUM(NbPlanches) FROM ALBUMS"
 
-            Stat_nbPlanches_Serie.ExecuteNonQuery()
-            nb_planches_total = ZeroSiVide(Stat_nbPlanches_Serie.ExecuteScalar()) 'On sait désormais la somme des planches (total)
+            Stat_nbPlanches_total.ExecuteNonQuery()
+            nb_planches_total = ZeroSiVide(Stat_nbPlanches_total.ExecuteScalar()) 'On sait désormais la somme des planches (total)
 
 
             Dim Value_Cote_totale As New OleDbCommand
@@ -199,7 +199,7 @@ Partial Public Class accueil
             Dim SerieParAuteur As Single = nbr_series / nbr_auteurs
 
 
-            Dim nbplanches_version_moy_serie As Integer = If(nbr_series = 0, 0, nb_planches_total / nbr_series)
+            Dim nb_planches_moyen_serie As Integer = If(nbr_series = 0, 0, nb_planches_total / nbr_series)
 
             Dim PrixParAlbumAchat As Integer = Achat_Total / nbr_albums
             Dim PrixParSerieAchat As Integer = If(nbr_series = 0, 0, Achat_Total / nbr_series)
@@ -227,7 +227,7 @@ Partial Public Class accueil
 
             graph_achat_tot.Text = Achat_Total & "€"
 
-            nbplanchesparserie.Text = "Nombre de planches moyen par série : " & nbplanches_version_moy_serie & ""
+            nbplanchesparserie.Text = "Nombre de planches moyen par série : " & nb_planches_moyen_serie & ""
             seriesparauteur.Text = SerieParAuteur & " Séries par auteur"
             nbplanchestotal.Text = "Nombre de planches total : " & nb_planches_total & ""
             nbplanchesmoyen.Text = "Nombre de planches moyen par album : " & nb_planches_moyen & ""
